@@ -18,12 +18,18 @@ Partial Class Form1
 	End Sub
 
     Private Sub cmdRun_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRun.Click
-        ' Errors from ACM.Run are ignored, so Pause is enabled even if the run did not start.
+        ' An error from ACM.Run is shown and leaves Run enabled and Pause disabled.
         On Error Resume Next
         cmdRun.Enabled = False
         ' The menu items mirror the buttons so both stay in step.
         mnuFileRun.Enabled = cmdRun.Enabled
         ACM.Run(False)
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description)
+            cmdRun.Enabled = True
+            mnuFileRun.Enabled = cmdRun.Enabled
+            Exit Sub
+        End If
         cmdPause.Enabled = True
         mnuFilePause.Enabled = cmdPause.Enabled
     End Sub

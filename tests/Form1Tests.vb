@@ -50,6 +50,24 @@ Public Class Form1Tests
             form.mnuFileRun.PerformClick()
             Assert.True(WaitFor(Function() form.Text5.Text <> held, 5))
             form.cmdPause.PerformClick()
+
+            ' A run that the modeler refuses, here because it has quit, is shown and leaves Run enabled.
+            Dim acm As AspenCustomModelerLibrary.AspenModelerSimulation =
+                GetType(Form1).GetField("ACM", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form)
+            acm.Application.Quit()
+            Dim shown As Integer
+            Using closer As New Timer With {.Interval = 200, .Enabled = True}
+                AddHandler closer.Tick, Sub()
+                                            For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot form).ToList()
+                                                shown += 1
+                                                box.Close()
+                                            Next
+                                        End Sub
+                form.cmdRun.PerformClick()
+            End Using
+            Assert.Equal(1, shown)
+            Assert.True(form.cmdRun.Enabled And form.mnuFileRun.Enabled)
+            Assert.False(form.cmdPause.Enabled Or form.mnuFilePause.Enabled)
         End Using
     End Sub
 
